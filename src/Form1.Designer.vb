@@ -232,7 +232,7 @@ Partial Class Form1
         Me.GroupOutputS.Size = New System.Drawing.Size(136, 158)
         Me.GroupOutputS.TabIndex = 4
         Me.GroupOutputS.TabStop = False
-        Me.GroupOutputS.Text = "Input Switches"
+        Me.GroupOutputS.Text = "Output Switches"
         '
         'lblOutput8
         '
@@ -393,7 +393,7 @@ Partial Class Form1
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(14, 13)
         Me.Label4.TabIndex = 14
-        Me.Label4.Text = "Z"
+        Me.Label4.Text = "Y"
         '
         'Label5
         '
