@@ -23,6 +23,20 @@ Public Class Form1Tests
         Return form.Controls.Find(name, True)(0).Text
     End Function
 
+    ' Checks the eight labels prefix1 to prefix8 against the texts that the code gives them.
+    Private Shared Sub AssertSwitches(ByVal form As Form, ByVal prefix As String, ByVal ParamArray expected() As String)
+        For i As Integer = 0 To 7
+            Assert.Equal(expected(i), TextOf(form, prefix & (i + 1)))
+        Next
+    End Sub
+
+    ' Types the two letters and the parameter into their boxes and clicks the button.
+    Private Shared Sub Send(ByVal form As Form, ByVal letters As String, ByVal parameter As String)
+        form.Controls.Find("txtTwoLetter", True)(0).Text = letters
+        form.Controls.Find("txtParameter", True)(0).Text = parameter
+        CType(form.Controls.Find("cmdSendCommand", True)(0), Button).PerformClick()
+    End Sub
+
     <Fact>
     Public Sub Status_ShowsEachFlagSetOrNot()
         Using form = ShowWith("Status", "42")
@@ -38,20 +52,16 @@ Public Class Form1Tests
     <Fact>
     Public Sub InputSwitches_LowBitsShowAsSwitches5To8AndHighBitsAs1To4()
         Using form = ShowWith("InputSwitches", "17")
-            Dim expected() As String = {"5 (ON)", "6 (OFF)", "7 (OFF)", "8 (OFF)", "1 (ON)", "2 (OFF)", "3 (OFF)", "4 (OFF)"}
-            For bit As Integer = 0 To 7
-                Assert.Equal("Input Switch " & expected(bit), TextOf(form, "lblInput" & (bit + 1)))
-            Next
+            AssertSwitches(form, "lblInput", "Input Switch 5 (ON)", "Input Switch 6 (OFF)", "Input Switch 7 (OFF)", "Input Switch 8 (OFF)",
+                           "Input Switch 1 (ON)", "Input Switch 2 (OFF)", "Input Switch 3 (OFF)", "Input Switch 4 (OFF)")
         End Using
     End Sub
 
     <Fact>
     Public Sub OutputSwitches_BitNShowsSwitchNPlus1()
         Using form = ShowWith("OutputSwitches", "5")
-            Dim expected() As String = {"1 (ON)", "2 (OFF)", "3 (ON)", "4 (OFF)", "5 (OFF)", "6 (OFF)", "7 (OFF)", "8 (OFF)"}
-            For bit As Integer = 0 To 7
-                Assert.Equal("Output Switch " & expected(bit), TextOf(form, "lblOutput" & (bit + 1)))
-            Next
+            AssertSwitches(form, "lblOutput", "Output Switch 1 (ON)", "Output Switch 2 (OFF)", "Output Switch 3 (ON)", "Output Switch 4 (OFF)",
+                           "Output Switch 5 (OFF)", "Output Switch 6 (OFF)", "Output Switch 7 (OFF)", "Output Switch 8 (OFF)")
         End Using
     End Sub
 
@@ -67,14 +77,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub SendCommand_WritesLettersCommaParameter()
         Using form = ShowWith()
-            form.Controls.Find("txtTwoLetter", True)(0).Text = "MX"
-            form.Controls.Find("txtParameter", True)(0).Text = "2.5"
-            CType(form.Controls.Find("cmdSendCommand", True)(0), Button).PerformClick()
+            Send(form, "MX", "2.5")
             Assert.Equal("MX,2.5", GetSetting("ShopBot", "UserData", "uCommand"))
-
-            form.Controls.Find("txtTwoLetter", True)(0).Text = ""
-            form.Controls.Find("txtParameter", True)(0).Text = ""
-            CType(form.Controls.Find("cmdSendCommand", True)(0), Button).PerformClick()
+            Send(form, "", "")
             Assert.Equal(",", GetSetting("ShopBot", "UserData", "uCommand"))
         End Using
     End Sub
