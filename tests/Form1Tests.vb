@@ -71,6 +71,7 @@ Public Class Form1Tests
             Assert.Equal("1.5", TextOf(form, "txtLocX"))
             Assert.Equal("-2.25", TextOf(form, "txtLocY"))
             Assert.Equal("0.75", TextOf(form, "txtLocZ"))
+            Assert.Equal("Y", TextOf(form, "Label4"))
         End Using
     End Sub
 
