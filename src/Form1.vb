@@ -154,16 +154,12 @@ Public Class Form1
     End Sub
 
     Private Sub GetLocations()
-        Dim lLocation As String
         ' Positions are shown as stored text, without parsing. A missing value shows "0".
-        lLocation = GetSetting("ShopBot", "UserData", "Loc_1", 0)
-        txtLocX.Text = lLocation
+        txtLocX.Text = GetSetting("ShopBot", "UserData", "Loc_1", 0)
 
-        lLocation = GetSetting("ShopBot", "UserData", "Loc_2", 0)
-        txtLocY.Text = lLocation
+        txtLocY.Text = GetSetting("ShopBot", "UserData", "Loc_2", 0)
 
-        lLocation = GetSetting("ShopBot", "UserData", "Loc_3", 0)
-        txtLocZ.Text = lLocation
+        txtLocZ.Text = GetSetting("ShopBot", "UserData", "Loc_3", 0)
 
     End Sub
 
